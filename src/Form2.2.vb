@@ -1,0 +1,220 @@
+Imports System.IO
+Imports System.Xml
+
+Partial Public Class Form2
+    Inherits System.Windows.Forms.Form
+#Region "PieceTogether"
+
+
+    ''' <summary>
+    ''' Rebuilds the data file from scratch out of the text boxes. Each value sits in its own
+    ''' element under Data, and the tag name decides what the value means, so tag spellings must
+    ''' stay exactly as written.
+    ''' </summary>
+    Private Sub Write_XML()
+
+
+
+        ' The file must already exist in the working directory, because DeleteFile throws when it
+        ' is missing. It has to be removed before the writer opens it, or appending would put this
+        ' document after the old one.
+        My.Computer.FileSystem.DeleteFile("Desktop_ToolBar_Data.xml")
+
+        ' The append flag only has an effect here if the delete above succeeded; after it, writing
+        ' starts in an empty file.
+        Dim objWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter("Desktop_ToolBar_Data.xml", True)
+        objWriter.WriteLine("<XML>")
+
+
+        objWriter.WriteLine("<Data>")
+
+
+        '*********************************************Heading and Buttons
+        objWriter.WriteLine("<Heading1>" + TextBox1.Text + "</Heading1>")
+        objWriter.WriteLine("<btn1>" + TextBox2.Text + "</btn1>")
+        objWriter.WriteLine("<Execute1>" + TextBox3.Text + "</Execute1>")
+        objWriter.WriteLine("<btn2>" + TextBox4.Text + "</btn2>")
+        objWriter.WriteLine("<Execute2>" + TextBox5.Text + "</Execute2>")
+        objWriter.WriteLine("<btn3>" + TextBox6.Text + "</btn3>")
+        objWriter.WriteLine("<Execute3>" + TextBox7.Text + "</Execute3>")
+        objWriter.WriteLine("<btn4>" + TextBox8.Text + "</btn4>")
+        objWriter.WriteLine("<Execute4>" + TextBox9.Text + "</Execute4>")
+        objWriter.WriteLine("<btn5>" + TextBox10.Text + "</btn5>")
+        objWriter.WriteLine("<Execute5>" + TextBox11.Text + "</Execute5>")
+        objWriter.WriteLine("<btn6>" + TextBox12.Text + "</btn6>")
+        objWriter.WriteLine("<Execute6>" + TextBox13.Text + "</Execute6>")
+        objWriter.WriteLine("<btn7>" + TextBox14.Text + "</btn7>")
+        objWriter.WriteLine("<Execute7>" + TextBox15.Text + "</Execute7>")
+        objWriter.WriteLine("<btn8>" + TextBox16.Text + "</btn8>")
+        objWriter.WriteLine("<Execute8>" + TextBox17.Text + "</Execute8>")
+
+        ' From this group on, the btn numbers count down while the Execute numbers count up. For
+        ' example, btn16 is written next to Execute11 and btn9 next to Execute18, so pairing by
+        ' position in the file gives the wrong label for a command.
+        objWriter.WriteLine("<Heading11>" + TextBox23.Text + "</Heading11>")
+        objWriter.WriteLine("<btn16>" + TextBox24.Text + "</btn16>")
+        objWriter.WriteLine("<Execute11>" + TextBox25.Text + "</Execute11>")
+        objWriter.WriteLine("<btn15>" + TextBox26.Text + "</btn15>")
+        objWriter.WriteLine("<Execute12>" + TextBox27.Text + "</Execute12>")
+        objWriter.WriteLine("<btn14>" + TextBox28.Text + "</btn14>")
+        objWriter.WriteLine("<Execute13>" + TextBox29.Text + "</Execute13>")
+        objWriter.WriteLine("<btn13>" + TextBox30.Text + "</btn13>")
+        objWriter.WriteLine("<Execute14>" + TextBox31.Text + "</Execute14>")
+        objWriter.WriteLine("<btn12>" + TextBox32.Text + "</btn12>")
+        objWriter.WriteLine("<Execute15>" + TextBox33.Text + "</Execute15>")
+        objWriter.WriteLine("<btn11>" + TextBox34.Text + "</btn11>")
+        objWriter.WriteLine("<Execute16>" + TextBox35.Text + "</Execute16>")
+        objWriter.WriteLine("<btn10>" + TextBox36.Text + "</btn10>")
+        objWriter.WriteLine("<Execute17>" + TextBox37.Text + "</Execute17>")
+        objWriter.WriteLine("<btn9>" + TextBox38.Text + "</btn9>")
+        objWriter.WriteLine("<Execute18>" + TextBox39.Text + "</Execute18>")
+
+
+        ' Each group's heading and Execute tags carry the group number as their tens digit:
+        ' Heading21 and Execute21 to Execute28 for this group, Heading31 for the next.
+        objWriter.WriteLine("<Heading21>" + TextBox45.Text + "</Heading21>")
+        objWriter.WriteLine("<btn24>" + TextBox46.Text + "</btn24>")
+        objWriter.WriteLine("<Execute21>" + TextBox47.Text + "</Execute21>")
+        objWriter.WriteLine("<btn23>" + TextBox48.Text + "</btn23>")
+        objWriter.WriteLine("<Execute22>" + TextBox49.Text + "</Execute22>")
+        objWriter.WriteLine("<btn22>" + TextBox50.Text + "</btn22>")
+        objWriter.WriteLine("<Execute23>" + TextBox51.Text + "</Execute23>")
+        objWriter.WriteLine("<btn21>" + TextBox52.Text + "</btn21>")
+        objWriter.WriteLine("<Execute24>" + TextBox53.Text + "</Execute24>")
+        objWriter.WriteLine("<btn20>" + TextBox54.Text + "</btn20>")
+        objWriter.WriteLine("<Execute25>" + TextBox55.Text + "</Execute25>")
+        objWriter.WriteLine("<btn19>" + TextBox56.Text + "</btn19>")
+        objWriter.WriteLine("<Execute26>" + TextBox57.Text + "</Execute26>")
+        objWriter.WriteLine("<btn18>" + TextBox58.Text + "</btn18>")
+        objWriter.WriteLine("<Execute27>" + TextBox59.Text + "</Execute27>")
+        objWriter.WriteLine("<btn17>" + TextBox60.Text + "</btn17>")
+        objWriter.WriteLine("<Execute28>" + TextBox61.Text + "</Execute28>")
+
+        objWriter.WriteLine("<Heading31>" + TextBox67.Text + "</Heading31>")
+        objWriter.WriteLine("<btn32>" + TextBox68.Text + "</btn32>")
+        objWriter.WriteLine("<Execute31>" + TextBox69.Text + "</Execute31>")
+        objWriter.WriteLine("<btn31>" + TextBox70.Text + "</btn31>")
+        objWriter.WriteLine("<Execute32>" + TextBox71.Text + "</Execute32>")
+        objWriter.WriteLine("<btn30>" + TextBox72.Text + "</btn30>")
+        objWriter.WriteLine("<Execute33>" + TextBox73.Text + "</Execute33>")
+        objWriter.WriteLine("<btn29>" + TextBox74.Text + "</btn29>")
+        objWriter.WriteLine("<Execute34>" + TextBox75.Text + "</Execute34>")
+        objWriter.WriteLine("<btn28>" + TextBox76.Text + "</btn28>")
+        objWriter.WriteLine("<Execute35>" + TextBox77.Text + "</Execute35>")
+        objWriter.WriteLine("<btn27>" + TextBox78.Text + "</btn27>")
+        objWriter.WriteLine("<Execute36>" + TextBox79.Text + "</Execute36>")
+        objWriter.WriteLine("<btn26>" + TextBox80.Text + "</btn26>")
+        objWriter.WriteLine("<Execute37>" + TextBox81.Text + "</Execute37>")
+        objWriter.WriteLine("<btn25>" + TextBox82.Text + "</btn25>")
+        objWriter.WriteLine("<Execute38>" + TextBox83.Text + "</Execute38>")
+
+        objWriter.WriteLine("<Heading41>" + TextBox89.Text + "</Heading41>")
+        objWriter.WriteLine("<btn40>" + TextBox90.Text + "</btn40>")
+        objWriter.WriteLine("<Execute41>" + TextBox91.Text + "</Execute41>")
+        objWriter.WriteLine("<btn39>" + TextBox92.Text + "</btn39>")
+        objWriter.WriteLine("<Execute42>" + TextBox93.Text + "</Execute42>")
+        objWriter.WriteLine("<btn38>" + TextBox94.Text + "</btn38>")
+        objWriter.WriteLine("<Execute43>" + TextBox95.Text + "</Execute43>")
+        objWriter.WriteLine("<btn37>" + TextBox96.Text + "</btn37>")
+        objWriter.WriteLine("<Execute44>" + TextBox97.Text + "</Execute44>")
+        objWriter.WriteLine("<btn36>" + TextBox98.Text + "</btn36>")
+        objWriter.WriteLine("<Execute45>" + TextBox99.Text + "</Execute45>")
+        objWriter.WriteLine("<btn35>" + TextBox100.Text + "</btn35>")
+        objWriter.WriteLine("<Execute46>" + TextBox101.Text + "</Execute46>")
+        objWriter.WriteLine("<btn34>" + TextBox102.Text + "</btn34>")
+        objWriter.WriteLine("<Execute47>" + TextBox103.Text + "</Execute47>")
+        objWriter.WriteLine("<btn33>" + TextBox104.Text + "</btn33>")
+        objWriter.WriteLine("<Execute48>" + TextBox105.Text + "</Execute48>")
+
+
+        '*************************************************FAVORITES
+        objWriter.WriteLine("<fav1>" + TextBox200.Text + "</fav1>")
+        objWriter.WriteLine("<fav2>" + TextBox201.Text + "</fav2>")
+        objWriter.WriteLine("<fav3>" + TextBox202.Text + "</fav3>")
+        objWriter.WriteLine("<fav4>" + TextBox203.Text + "</fav4>")
+        objWriter.WriteLine("<fav5>" + TextBox204.Text + "</fav5>")
+        objWriter.WriteLine("<fav6>" + TextBox205.Text + "</fav6>")
+        objWriter.WriteLine("<fav7>" + TextBox206.Text + "</fav7>")
+        objWriter.WriteLine("<fav8>" + TextBox207.Text + "</fav8>")
+
+
+        ' The ftav tags are a second set of eight, separate from fav1 to fav8. The spelling is
+        ' part of the file format.
+        objWriter.WriteLine("<ftav1>" + TextBox208.Text + "</ftav1>")
+        objWriter.WriteLine("<ftav2>" + TextBox209.Text + "</ftav2>")
+        objWriter.WriteLine("<ftav3>" + TextBox210.Text + "</ftav3>")
+        objWriter.WriteLine("<ftav4>" + TextBox211.Text + "</ftav4>")
+        objWriter.WriteLine("<ftav5>" + TextBox212.Text + "</ftav5>")
+        objWriter.WriteLine("<ftav6>" + TextBox213.Text + "</ftav6>")
+        objWriter.WriteLine("<ftav7>" + TextBox214.Text + "</ftav7>")
+        objWriter.WriteLine("<ftav8>" + TextBox215.Text + "</ftav8>")
+
+        '*************************************************keys
+
+
+        objWriter.WriteLine("<key1>" + TextBox300.Text + "</key1>")
+        objWriter.WriteLine("<key2>" + TextBox301.Text + "</key2>")
+        objWriter.WriteLine("<key3>" + TextBox302.Text + "</key3>")
+        objWriter.WriteLine("<key4>" + TextBox303.Text + "</key4>")
+        objWriter.WriteLine("<key5>" + TextBox304.Text + "</key5>")
+        objWriter.WriteLine("<key6>" + TextBox305.Text + "</key6>")
+        objWriter.WriteLine("<key7>" + TextBox306.Text + "</key7>")
+        objWriter.WriteLine("<key8>" + TextBox307.Text + "</key8>")
+        objWriter.WriteLine("<key9>" + TextBox308.Text + "</key9>")
+        objWriter.WriteLine("<key10>" + TextBox309.Text + "</key10>")
+
+        objWriter.WriteLine("</Data>")
+
+
+        objWriter.WriteLine("</XML>")
+        ' Close flushes the buffered lines to disk. Until it runs, the file may hold only part of
+        ' the document.
+        objWriter.Close()
+
+    End Sub
+
+    ''' <summary>
+    ''' Saves the settings, then applies them, then hides the window.
+    ''' </summary>
+    Private Sub Button72_Click(sender As Object, e As EventArgs) Handles Button72.Click
+
+
+        Write_XML()
+        ' The file is fully written and closed before this call, so anything it reads from the
+        ' file sees the new values.
+        Assign_Tabs_Buttons()
+
+        ' Hide keeps this form and its text boxes in memory, so the entries are still there when
+        ' the window is shown again.
+        Me.Hide()
+
+    End Sub
+
+    Private Sub Button83_Click(sender As Object, e As EventArgs) Handles Button83.Click
+        ' A bare file name goes to the shell, which opens it with the program associated with its
+        ' type, relative to the working directory.
+        System.Diagnostics.Process.Start("about.jpg")
+    End Sub
+
+    Private Sub Button82_Click(sender As Object, e As EventArgs) Handles Button82.Click
+        System.Diagnostics.Process.Start("help.mp4")
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+
+        System.Diagnostics.Process.Start("https://www.youtube.com/user/ExampleChannel")
+
+    End Sub
+
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        System.Diagnostics.Process.Start("http://www.toolbar-author.example")
+    End Sub
+#End Region
+
+#Region "Comment"
+
+
+
+
+#End Region
+End Class
