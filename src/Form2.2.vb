@@ -174,6 +174,142 @@ Partial Public Class Form2
     End Sub
 
     ''' <summary>
+    ''' Reads the data file back into the very boxes Write_XML takes each tag from, then shows the
+    ''' titles and captions on Form1.
+    ''' </summary>
+    Friend Sub Query_XML()
+
+        Dim objDocument As New XmlDocument()
+        objDocument.Load("Desktop_ToolBar_Data.xml")
+        Dim objData As XmlNode = objDocument.SelectSingleNode("XML/Data")
+
+        '*********************************************Heading and Buttons
+        TextBox1.Text = objData("Heading1").InnerText
+        TextBox2.Text = objData("btn1").InnerText
+        TextBox3.Text = objData("Execute1").InnerText
+        TextBox4.Text = objData("btn2").InnerText
+        TextBox5.Text = objData("Execute2").InnerText
+        TextBox6.Text = objData("btn3").InnerText
+        TextBox7.Text = objData("Execute3").InnerText
+        TextBox8.Text = objData("btn4").InnerText
+        TextBox9.Text = objData("Execute4").InnerText
+        TextBox10.Text = objData("btn5").InnerText
+        TextBox11.Text = objData("Execute5").InnerText
+        TextBox12.Text = objData("btn6").InnerText
+        TextBox13.Text = objData("Execute6").InnerText
+        TextBox14.Text = objData("btn7").InnerText
+        TextBox15.Text = objData("Execute7").InnerText
+        TextBox16.Text = objData("btn8").InnerText
+        TextBox17.Text = objData("Execute8").InnerText
+
+        TextBox23.Text = objData("Heading11").InnerText
+        TextBox24.Text = objData("btn16").InnerText
+        TextBox25.Text = objData("Execute11").InnerText
+        TextBox26.Text = objData("btn15").InnerText
+        TextBox27.Text = objData("Execute12").InnerText
+        TextBox28.Text = objData("btn14").InnerText
+        TextBox29.Text = objData("Execute13").InnerText
+        TextBox30.Text = objData("btn13").InnerText
+        TextBox31.Text = objData("Execute14").InnerText
+        TextBox32.Text = objData("btn12").InnerText
+        TextBox33.Text = objData("Execute15").InnerText
+        TextBox34.Text = objData("btn11").InnerText
+        TextBox35.Text = objData("Execute16").InnerText
+        TextBox36.Text = objData("btn10").InnerText
+        TextBox37.Text = objData("Execute17").InnerText
+        TextBox38.Text = objData("btn9").InnerText
+        TextBox39.Text = objData("Execute18").InnerText
+
+        TextBox45.Text = objData("Heading21").InnerText
+        TextBox46.Text = objData("btn24").InnerText
+        TextBox47.Text = objData("Execute21").InnerText
+        TextBox48.Text = objData("btn23").InnerText
+        TextBox49.Text = objData("Execute22").InnerText
+        TextBox50.Text = objData("btn22").InnerText
+        TextBox51.Text = objData("Execute23").InnerText
+        TextBox52.Text = objData("btn21").InnerText
+        TextBox53.Text = objData("Execute24").InnerText
+        TextBox54.Text = objData("btn20").InnerText
+        TextBox55.Text = objData("Execute25").InnerText
+        TextBox56.Text = objData("btn19").InnerText
+        TextBox57.Text = objData("Execute26").InnerText
+        TextBox58.Text = objData("btn18").InnerText
+        TextBox59.Text = objData("Execute27").InnerText
+        TextBox60.Text = objData("btn17").InnerText
+        TextBox61.Text = objData("Execute28").InnerText
+
+        TextBox67.Text = objData("Heading31").InnerText
+        TextBox68.Text = objData("btn32").InnerText
+        TextBox69.Text = objData("Execute31").InnerText
+        TextBox70.Text = objData("btn31").InnerText
+        TextBox71.Text = objData("Execute32").InnerText
+        TextBox72.Text = objData("btn30").InnerText
+        TextBox73.Text = objData("Execute33").InnerText
+        TextBox74.Text = objData("btn29").InnerText
+        TextBox75.Text = objData("Execute34").InnerText
+        TextBox76.Text = objData("btn28").InnerText
+        TextBox77.Text = objData("Execute35").InnerText
+        TextBox78.Text = objData("btn27").InnerText
+        TextBox79.Text = objData("Execute36").InnerText
+        TextBox80.Text = objData("btn26").InnerText
+        TextBox81.Text = objData("Execute37").InnerText
+        TextBox82.Text = objData("btn25").InnerText
+        TextBox83.Text = objData("Execute38").InnerText
+
+        TextBox89.Text = objData("Heading41").InnerText
+        TextBox90.Text = objData("btn40").InnerText
+        TextBox91.Text = objData("Execute41").InnerText
+        TextBox92.Text = objData("btn39").InnerText
+        TextBox93.Text = objData("Execute42").InnerText
+        TextBox94.Text = objData("btn38").InnerText
+        TextBox95.Text = objData("Execute43").InnerText
+        TextBox96.Text = objData("btn37").InnerText
+        TextBox97.Text = objData("Execute44").InnerText
+        TextBox98.Text = objData("btn36").InnerText
+        TextBox99.Text = objData("Execute45").InnerText
+        TextBox100.Text = objData("btn35").InnerText
+        TextBox101.Text = objData("Execute46").InnerText
+        TextBox102.Text = objData("btn34").InnerText
+        TextBox103.Text = objData("Execute47").InnerText
+        TextBox104.Text = objData("btn33").InnerText
+        TextBox105.Text = objData("Execute48").InnerText
+
+        '*************************************************FAVORITES
+        TextBox200.Text = objData("fav1").InnerText
+        TextBox201.Text = objData("fav2").InnerText
+        TextBox202.Text = objData("fav3").InnerText
+        TextBox203.Text = objData("fav4").InnerText
+        TextBox204.Text = objData("fav5").InnerText
+        TextBox205.Text = objData("fav6").InnerText
+        TextBox206.Text = objData("fav7").InnerText
+        TextBox207.Text = objData("fav8").InnerText
+
+        TextBox208.Text = objData("ftav1").InnerText
+        TextBox209.Text = objData("ftav2").InnerText
+        TextBox210.Text = objData("ftav3").InnerText
+        TextBox211.Text = objData("ftav4").InnerText
+        TextBox212.Text = objData("ftav5").InnerText
+        TextBox213.Text = objData("ftav6").InnerText
+        TextBox214.Text = objData("ftav7").InnerText
+        TextBox215.Text = objData("ftav8").InnerText
+
+        '*************************************************keys
+        TextBox300.Text = objData("key1").InnerText
+        TextBox301.Text = objData("key2").InnerText
+        TextBox302.Text = objData("key3").InnerText
+        TextBox303.Text = objData("key4").InnerText
+        TextBox304.Text = objData("key5").InnerText
+        TextBox305.Text = objData("key6").InnerText
+        TextBox306.Text = objData("key7").InnerText
+        TextBox307.Text = objData("key8").InnerText
+        TextBox308.Text = objData("key9").InnerText
+        TextBox309.Text = objData("key10").InnerText
+
+        Assign_Tabs_Buttons()
+
+    End Sub
+
+    ''' <summary>
     ''' Saves the settings, then applies them, then hides the window.
     ''' </summary>
     Private Sub Button72_Click(sender As Object, e As EventArgs) Handles Button72.Click
