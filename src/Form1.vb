@@ -99,4 +99,5 @@ Public Class Form1
         End Select
         If text <> "" Then Clipboard.SetText(text)
     End Sub
+
 End Class
