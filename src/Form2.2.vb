@@ -15,13 +15,12 @@ Partial Public Class Form2
 
 
 
-        ' The file must already exist in the working directory, because DeleteFile throws when it
-        ' is missing. It has to be removed before the writer opens it, or appending would put this
-        ' document after the old one.
-        My.Computer.FileSystem.DeleteFile("Desktop_ToolBar_Data.xml")
+        ' An existing file has to be removed before the writer opens it, or appending would put
+        ' this document after the old one. On a first run there is none yet.
+        If My.Computer.FileSystem.FileExists("Desktop_ToolBar_Data.xml") Then My.Computer.FileSystem.DeleteFile("Desktop_ToolBar_Data.xml")
 
-        ' The append flag only has an effect here if the delete above succeeded; after it, writing
-        ' starts in an empty file.
+        ' No file is left at this point, so the append flag has no effect and writing starts in an
+        ' empty file.
         Dim objWriter As System.IO.StreamWriter = My.Computer.FileSystem.OpenTextFileWriter("Desktop_ToolBar_Data.xml", True)
         objWriter.WriteLine("<XML>")
 
@@ -179,6 +178,11 @@ Partial Public Class Form2
     ''' </summary>
     Friend Sub Query_XML()
 
+        ' Before the first save there is no file, and the boxes keep their defaults.
+        If Not My.Computer.FileSystem.FileExists("Desktop_ToolBar_Data.xml") Then
+            Assign_Tabs_Buttons()
+            Exit Sub
+        End If
         Dim objDocument As New XmlDocument()
         objDocument.Load("Desktop_ToolBar_Data.xml")
         Dim objData As XmlNode = objDocument.SelectSingleNode("XML/Data")

@@ -47,6 +47,17 @@ Public Class SettingsTests
     End Sub
 
     <Fact>
+    Public Sub X_OnAFirstRunCreatesTheDataFile()
+        File.Delete(DataFile)
+        Start().Button63.PerformClick()
+        Forms.Form2.TextBox2.Text = "Mail"
+
+        Forms.Form2.Button72.PerformClick()
+
+        Assert.Contains("<btn1>Mail</btn1>", File.ReadAllText(DataFile))
+    End Sub
+
+    <Fact>
     Public Sub Restart_ReadsEverySavedValueBackIntoTheBoxItCameFrom()
         Start().Button63.PerformClick()
         For Each box In Boxes()
