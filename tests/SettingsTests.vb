@@ -61,7 +61,7 @@ Public Class SettingsTests
     Public Sub Restart_ReadsEverySavedValueBackIntoTheBoxItCameFrom()
         Start().Button63.PerformClick()
         For Each box In Boxes()
-            box.Text = box.Name
+            box.Text = box.Name & " & <co>"
         Next
         Forms.Form2.Button72.PerformClick()
 
@@ -69,7 +69,7 @@ Public Class SettingsTests
 
         Assert.Equal(111, Boxes().Count)
         For Each box In Boxes()
-            Assert.Equal(box.Name, box.Text)
+            Assert.Equal(box.Name & " & <co>", box.Text)
         Next
     End Sub
 
