@@ -3,7 +3,6 @@ Imports System.Xml
 
 Partial Public Class Form2
     Inherits System.Windows.Forms.Form
-#Region "PieceTogether"
 
 
     ''' <summary>
@@ -349,12 +348,4 @@ Partial Public Class Form2
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         System.Diagnostics.Process.Start("http://www.toolbar-author.example")
     End Sub
-#End Region
-
-#Region "Comment"
-
-
-
-
-#End Region
 End Class
