@@ -1,9 +1,3 @@
-Partial Public Class Form2
-    Inherits System.Windows.Forms.Form
-
-End Class
-
-
 Namespace My
     
     <Global.System.Runtime.CompilerServices.CompilerGeneratedAttribute(),  _
